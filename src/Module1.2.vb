@@ -40,6 +40,8 @@ Partial Module Module1
                 frm.Close()
             End If
             JKTimer.Enabled = True
+            Form_PokazZlecen.Timer1.Enabled = True
+            Form_PokazZlecen.Timer2.Enabled = True
         End If
         ' start_apl is cleared on every tick. Only the pass where it was True skips the result
         ' screens; later wraps to order 0 show them.
@@ -74,7 +76,7 @@ Partial Module Module1
                 Dim DataPoprawna As Date = Mid(dane_Now_stary(2).ToString.Trim, 7, 4) & "-" & Mid(dane_Now_stary(2).ToString.Trim, 4, 2) & "-" & Mid(dane_Now_stary(2).ToString.Trim, 1, 2)
                 ' Interval 4 is DateInterval.Day. The count turns negative once the deadline has
                 ' passed.
-                Form_PokazZlecen.Label_DoKonca.Text = Format(DateDiff(4, Now.Date, DataPoprawna), "####0") & " dni" 'Termin realizacji
+                Form_PokazZlecen.Label_DoKonca.Text = Format(DateDiff(DateInterval.Day, Now.Date, DataPoprawna), "####0") & " dni" 'Termin realizacji
                 Form_PokazZlecen.Label_Termin.Text = dane_Now_stary(2).ToString.Trim
                 Form_PokazZlecen.Label_Zlecenie.Text = jednoZLecenie & " " & dane_Now_stary(1).ToString.Trim
                 Form_PokazZlecen.Label_NRZlecenia.Text = "(" & _aktualneNR + 1 & "/" & _aktualne.Count & ")"
@@ -331,7 +333,7 @@ Partial Module Module1
                 Form_PokazZlecen2Em1.Label_Godzina.Text = Format(CDbl(dane_Now_stary(4)), "# ### ##0")
 
                 Dim DataPoprawna As Date = Mid(dane_Now_stary(2).ToString.Trim, 7, 4) & "-" & Mid(dane_Now_stary(2).ToString.Trim, 4, 2) & "-" & Mid(dane_Now_stary(2).ToString.Trim, 1, 2)
-                Form_PokazZlecen2Em1.Label_DoKonca.Text = Format(DateDiff(4, Now.Date, DataPoprawna), "####0") & " dni"
+                Form_PokazZlecen2Em1.Label_DoKonca.Text = Format(DateDiff(DateInterval.Day, Now.Date, DataPoprawna), "####0") & " dni"
                 Form_PokazZlecen2Em1.Label_Termin.Text = dane_Now_stary(2).ToString.Trim
                 Form_PokazZlecen2Em1.Label_Zlecenie.Text = jednoZLecenie.ToString.Trim & " " & dane_Now_stary(1).ToString.Trim
                 ' The order name and counter go to both screens so they always show the same

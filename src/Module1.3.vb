@@ -259,7 +259,7 @@ Partial Public Module Module1
 
                 ' A description file named after the order id is read from the registry folder. If
                 ' it is missing or unreadable, the description stays empty.
-                Dim Input_Raport_txt As New System.IO.StreamReader(JK_Biblioteka_1.JK_Rejestry.Rejestr_Odczytaj("Ścieżka do plików TXT") + IIf(Not InStrRev(JK_Biblioteka_1.JK_Rejestry.Rejestr_Odczytaj("Ścieżka do plików TXT"), "\") = 1, "\", "") & _tmp & ".txt", System.Text.Encoding.Default)
+                Dim Input_Raport_txt As New System.IO.StreamReader((JK_Biblioteka_1.JK_Rejestry.Rejestr_Odczytaj("Ścieżka do plików TXT") + IIf(Not InStrRev(JK_Biblioteka_1.JK_Rejestry.Rejestr_Odczytaj("Ścieżka do plików TXT"), "\") = 1, "\", "") & _tmp & ".txt").ToString, System.Text.Encoding.Default)
                 opis = Input_Raport_txt.ReadToEnd()
                 Input_Raport_txt.Close()
             Catch ex As Exception
