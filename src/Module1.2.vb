@@ -252,7 +252,7 @@ Partial Module Module1
                         Form_PokazZlecen.Label_Razem1.Text = Format(razem_kMaterialow, "####0.000")
                         Form_PokazZlecen.Label_Razem11.Text = Format(razem_bezMateriał, "####0.000")
                         Form_PokazZlecen.Label_Razem111.Text = Format(zaokraglone_calosc, "####0.000")
-                        Form_PokazZlecen.Label_Razem1111.Text = Format(CDbl(Form_PokazZlecen.Label_Razem1111.Text) + zaokraglone_braki, "####0.000")
+                        Form_PokazZlecen.Label_Razem1111.Text = Format(zaokraglone_braki, "####0.000")
                     End If
                 Next
                 If wysokosci_controlow Then

@@ -18,6 +18,11 @@ Module Pomocnik
                                         akcja()
                                     Catch ex As Exception
                                         blad = ex
+                                    Finally
+                                        JKTimer.Enabled = False
+                                        For Each okno In Application.OpenForms.Cast(Of Form).ToList()
+                                            okno.Dispose()
+                                        Next
                                     End Try
                                 End Sub)
         watek.SetApartmentState(ApartmentState.STA)
@@ -39,21 +44,33 @@ Module Pomocnik
     End Function
 
     ''' <summary>
-    ''' Answers the next visible form of type T, once, from a timer that ticks inside its modal loop.
+    ''' Calls the action on each new appearance of a visible form of type T, from a timer that
+    ''' ticks inside the modal loops.
     ''' </summary>
-    Public Function Odpowiedz(Of T As Form)(ByVal akcja As Action(Of T)) As Windows.Forms.Timer
-        Dim zegar As New Windows.Forms.Timer With {.Interval = 50}
+    Public Function Obsluguj(Of T As Form)(ByVal akcja As Action(Of T)) As Windows.Forms.Timer
+        Dim zegar As New Windows.Forms.Timer With {.Interval = 20}
+        Dim ostatnie As Form = Nothing
         AddHandler zegar.Tick, Sub()
+                                   Dim widoczne As Form = Nothing
                                    For Each okno As Form In Application.OpenForms
-                                       If TypeOf okno Is T AndAlso okno.Visible Then
-                                           zegar.Stop()
-                                           akcja(DirectCast(okno, T))
-                                           Exit For
-                                       End If
+                                       If TypeOf okno Is T AndAlso okno.Visible Then widoczne = okno
                                    Next
+                                   If widoczne IsNot Nothing And widoczne IsNot ostatnie Then akcja(DirectCast(widoczne, T))
+                                   ostatnie = widoczne
                                End Sub
         zegar.Start()
         Return zegar
+    End Function
+
+    ''' <summary>
+    ''' Answers the message boxes that come, in turn, with these results, and keeps their texts.
+    ''' </summary>
+    Public Function Odpowiadaj(ByVal teksty As List(Of String), ByVal ParamArray wyniki() As DialogResult) As Windows.Forms.Timer
+        Dim kolejka As New Queue(Of DialogResult)(wyniki)
+        Return Obsluguj(Of Form_Komunikat)(Sub(okno)
+                                               teksty.Add(Kontrolka(Of Label)(okno, "Label_Tresc").Text)
+                                               okno.DialogResult = kolejka.Dequeue()
+                                           End Sub)
     End Function
 
     Public Function Kontrolka(Of T As Control)(ByVal okno As Control, ByVal nazwa As String) As T
@@ -63,6 +80,17 @@ Module Pomocnik
     Public Sub Wyczysc_Ustawienia()
         Registry.CurrentUser.DeleteSubKeyTree("Software\" & Application.ProductName, False)
     End Sub
+
+    ''' <summary>
+    ''' A card as text: worker|hours|planned|done|result, and "!" when it is red.
+    ''' </summary>
+    Public Function Karty(ByVal panel As Control) As List(Of String)
+        Dim wynik As New List(Of String)
+        For Each karta As UserControl1 In panel.Controls
+            wynik.Add(karta.Label_Wykonawca.Text & "|" & karta.Label_Godziny.Text & "|" & karta.Label_Zadane.Text & "|" & karta.Label_Przepr.Text & "|" & karta.Label_Wynik.Text & If(karta.Label_Wynik.ForeColor = Color.Red, "!", ""))
+        Next
+        Return wynik
+    End Function
 
     Public Function Termin(ByVal dni As Integer) As String
         Return Today.AddDays(dni).ToString("dd.MM.yyyy")
