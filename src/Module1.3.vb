@@ -273,7 +273,7 @@ Partial Public Module Module1
             Catch ex As Exception
                 _tmp2 = 0
             End Try
-            Form_PokazZlecen.ProgressBar1.Value = 0
+            Form_Pokaz_Zlecen.ProgressBar1.Value = 0
             For Each _zaawans_row In _zaawans
                 If _zaawans_row(0) = _tmp Then
                     ' ProgressBar.Value throws when outside Minimum..Maximum. That exception is

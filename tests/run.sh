@@ -1,14 +1,13 @@
 #!/usr/bin/env bash
 # Builds the program, the stubs and the tests, then runs the tests under Mono and Xvfb,
-# with a HOME (so a registry) and a working folder (so c:/JK_Pokaz_Zlecen) of their own.
+# with a HOME (so a registry) of their own.
 set -euo pipefail
 cd "$(dirname "$0")"
-dotnet build Testy.vbproj -nologo -v q
+dotnet build Testy.vbproj -nologo -v q -clp:ErrorsOnly
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 testy="$PWD/bin/Debug/net48/Testy.dll"
 work=$(mktemp -d)
 cd "$work"
-mkdir -p c:/JK_Pokaz_Zlecen
 set +e
 HOME="$work" MONO_IOMAP=all xvfb-run -a mono "$runner" "$testy" 2>&1 | tee wynik.txt
 rc=${PIPESTATUS[0]}
