@@ -77,8 +77,15 @@ Module Pomocnik
         Return DirectCast(okno.Controls.Find(nazwa, True)(0), T)
     End Function
 
+    ''' <summary>
+    ''' The tests' HOME is their own, so every key under Software is the program's.
+    ''' </summary>
     Public Sub Wyczysc_Ustawienia()
-        Registry.CurrentUser.DeleteSubKeyTree("Software\" & Application.ProductName, False)
+        Using software = Registry.CurrentUser.CreateSubKey("Software")
+            For Each nazwa In software.GetSubKeyNames()
+                software.DeleteSubKeyTree(nazwa)
+            Next
+        End Using
     End Sub
 
     ''' <summary>
