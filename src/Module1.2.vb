@@ -39,9 +39,9 @@ Partial Module Module1
                 frm.ShowDialog()
                 frm.Close()
             End If
-            JKTimer.Enabled = True
-            Form_PokazZlecen.Timer1.Enabled = True
-            Form_PokazZlecen.Timer2.Enabled = True
+            JKTimer.Enabled = JK_Biblioteka_1.JK_Rejestry.Rejestr_Odczytaj("Pokazuj jeden ekran <tak/nie>").ToString.ToUpper = "TAK"
+            Form_PokazZlecen.Timer1.Enabled = JKTimer.Enabled
+            Form_PokazZlecen.Timer2.Enabled = JKTimer.Enabled
         End If
         ' start_apl is cleared on every tick. Only the pass where it was True skips the result
         ' screens; later wraps to order 0 show them.

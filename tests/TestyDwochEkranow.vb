@@ -23,6 +23,7 @@ Public Class TestyDwochEkranow
                     Assert.Equal({"Z002 Most", "(2/2)"}, {em1.Label_Zlecenie.Text, em1.Label_NRZlecenia.Text})
                     Assert.Equal("Z002 Most", em2.Label_Zlecenie.Text)
                     Assert.True(em1.Timer1.Enabled)
+                    Assert.False(JKTimer.Enabled)
                 End Sub)
     End Sub
 
