@@ -11,8 +11,6 @@ Partial Class Form_wynik2
         '
         'Form_wynik2
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.ClientSize = New System.Drawing.Size(1024, 768)
         Me.Name = "Form_wynik2"
         Me.ResumeLayout(False)
 
