@@ -91,6 +91,7 @@ Public Class Form_PokazZlecen
     Private Sub TSB_Autor_Click(sender As System.Object, e As System.EventArgs) Handles TSB_Autor.Click
         Dim autor As New Form_Autor
         autor.ShowDialog(Me)
+        autor.Dispose()
     End Sub
     Private Sub TSB_Konfiguracja_Click(sender As System.Object, e As System.EventArgs) Handles TSB_Konfiguracja.Click
 
@@ -100,6 +101,7 @@ Public Class Form_PokazZlecen
         Timer1.Enabled = False
         Timer2.Enabled = False
         Log_serwer.ShowDialog(Me)
+        Log_serwer.Dispose()
         Call Komunikat("Czerwone", "ICO_Uwaga", "Uwaga", "Aby zmiany zostały wprowadzone uruchom ponownie aplikację!", , "ICO_OK")
         Timer1.Enabled = True
         Timer2.Enabled = True

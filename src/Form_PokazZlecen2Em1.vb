@@ -19,6 +19,7 @@ Public Class Form_PokazZlecen2Em1
         Dim Ta As New Form_Autor
         Timer3.Enabled = False
         Ta.ShowDialog(Me)
+        Ta.Dispose()
         Timer3.Enabled = True
     End Sub
 
@@ -95,6 +96,7 @@ Public Class Form_PokazZlecen2Em1
         Timer1.Enabled = False
         Timer3.Enabled = False
         OF00.ShowDialog(Me)
+        OF00.Dispose()
         Komunikat("Czerwone", "ICO_Uwaga", "Uwaga", "Aby zmiany zostały wprowadzone uruchom ponownie aplikację!", "", "ICO_OK", "", "")
         Timer1.Enabled = True
         Timer3.Enabled = True

@@ -18,6 +18,7 @@ Public Class Form_PokazZlecen2Em2
         ' under it.
         Timer3.Enabled = False
         formularz.ShowDialog(Me)
+        formularz.Dispose()
         Timer3.Enabled = True
 
     End Sub
@@ -29,6 +30,7 @@ Public Class Form_PokazZlecen2Em2
         Timer2.Enabled = False
         Timer3.Enabled = False
         formularz.ShowDialog(Me)
+        formularz.Dispose()
 
         ' This message appears every time the dialog closes, whether or not anything changed.
         Form_Komunikat_Module.Komunikat("Czerwone", "ICO_Uwaga", "Uwaga", "Aby zmiany zostały wprowadzone uruchom ponownie aplikację!", "", "ICO_OK", "", "")

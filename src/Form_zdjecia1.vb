@@ -6,7 +6,7 @@ Public Class Form_zdjecia1
     Dim pom_imi As Boolean = False
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        If _zdjecia1.Count > 1 And numer_zdjecia < _zdjecia1.Count Then
+        If _zdjecia1.Count > 0 And numer_zdjecia < _zdjecia1.Count Then
             numer_zdjecia += 1
             Try
                 PictureBox1.Load(JK_Biblioteka_1.Module_JK_Funkcje.JK_Path_Separator(JK_Rejestry.Rejestr_Odczytaj("Ścieżka do plików TXT"), "\") & _zdjecia1(numer_zdjecia - 1)(0))

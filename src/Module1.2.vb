@@ -105,7 +105,11 @@ Partial Module Module1
             ' Any exception while building the cards is swallowed by the empty Catch. Cards added
             ' so far stay in the panel, and the totals keep the values last written.
             Try
-                ' The panel is cleared each tick, so it holds only the cards of the current order.
+                ' The panel is cleared each tick, so it holds only the cards of the current order; the
+                ' old cards are disposed.
+                For i = Form_PokazZlecen.FlowLayoutPanel111.Controls.Count - 1 To 0 Step -1
+                    Form_PokazZlecen.FlowLayoutPanel111.Controls(i).Dispose()
+                Next
                 Form_PokazZlecen.FlowLayoutPanel111.Controls.Clear()
                 Dim razem_kMaterialow As Double = 0 'Napiały o zaokragleniu => napiały_kMaterialow & napiały_bez_kMaterialow 
                 Dim razem_bezMateriał As Double = 0
@@ -361,6 +365,9 @@ Partial Module Module1
                 Form_PokazZlecen2Em1.Label_Razem.Text = 0
             End Try
             Try
+                For i = Form_PokazZlecen2Em1.FlowLayoutPanel1.Controls.Count - 1 To 0 Step -1
+                    Form_PokazZlecen2Em1.FlowLayoutPanel1.Controls(i).Dispose()
+                Next
                 Form_PokazZlecen2Em1.FlowLayoutPanel1.Controls.Clear()
                 Dim razem_kMaterialow As Double = 0 'Napiały o zaokragleniu => napiały_kMaterialow & napiały_bez_kMaterialow 
                 Dim razem_bezMateriał As Double = 0 'Suma kosztów z materiałami

@@ -299,10 +299,10 @@ Partial Public Module Module1
                 End If
             Next
             Try
-                ' If the value is not numeric, the key is left out, so this order's line in the
-                ' text file has one field fewer.
+                ' If the value is not numeric, it is kept as read, so the line keeps all its fields.
                 _KartaDomyslna.Add({"koszt_matR", Format(CDbl(Koszt_Materialy_R), "# ### ##0")})
             Catch ex As Exception
+                _KartaDomyslna.Add({"koszt_matR", Koszt_Materialy_R})
             End Try
 
             _KartaDomyslna.Add({"koszt_usl_obcych", Form_Pokaz_Zlecen.Label_KObcych.Text})
@@ -316,6 +316,7 @@ Partial Public Module Module1
             Try
                 _KartaDomyslna.Add({"koszt_usl_obcychR", Format(CDbl(Koszt_Obce_R), "# ### ##0")})
             Catch ex As Exception
+                _KartaDomyslna.Add({"koszt_usl_obcychR", Koszt_Obce_R})
             End Try
             _KartaDomyslna.Add({"zysk_firmy", Form_Pokaz_Zlecen.Label_Zysk.Text})
             _KartaDomyslna.Add({"koszt_rob", Form_Pokaz_Zlecen.Label_KRobocizny.Text})
@@ -359,7 +360,7 @@ Partial Public Module Module1
             If _KartaDomyslna.Count > 0 Then
                 Dim _linia As String = ""
                 For Each _domyslna_row In _KartaDomyslna
-                    _linia &= _domyslna_row(1) & ";"
+                    _linia &= Replace(Replace(Replace(CStr(_domyslna_row(1)), vbCr, ""), vbLf, " "), ";", ",") & ";"
                 Next
                 Tmp_text &= _linia & vbNewLine
             End If
@@ -374,13 +375,14 @@ Partial Public Module Module1
 
 
         ' The header is prepended after the loop so it appears once, above all order lines.
-        Tmp_text = "zlecenie;termin;do_konca;koszt_1_rgb;koszt_mat;koszt_usl_obcych;zysk_firmy;koszt_rob;razem;informacje_do_zlecenia;s1;s2;s3;" & vbNewLine & Tmp_text
+        Tmp_text = "zlecenie;termin;do_konca;koszt_1_rgb;koszt_mat;koszt_matR;koszt_usl_obcych;koszt_usl_obcychR;zysk_firmy;koszt_rob;razem;informacje_do_zlecenia;s1;s2;s3;" & vbNewLine & Tmp_text
         Try
-            ' The folder must already exist. If opening or writing fails, the text is cleared and
-            ' the file is not produced.
+            ' The folder must already exist. If opening or writing fails, the text is cleared, the
+            ' file is not produced and the user is told.
             Raport_txt = New System.IO.StreamWriter("c:\JK_Pokaz_Zlecen\wydruk.txt", False, System.Text.Encoding.Default)
             Raport_txt.Write(Tmp_text)
         Catch ex As Exception
+            Komunikat("Czerwone", "ICO_Uwaga", "Uwaga", ex.Message, , "ICO_OK")
             Tmp_text = ""
         End Try
         Try
@@ -395,6 +397,7 @@ Partial Public Module Module1
             Raport2_txt = New System.IO.StreamWriter("c:\JK_Pokaz_Zlecen\wydruk2.txt", False, System.Text.Encoding.Default)
             Raport2_txt.Write(Tmp_text2)
         Catch ex As Exception
+            Komunikat("Czerwone", "ICO_Uwaga", "Uwaga", ex.Message, , "ICO_OK")
             Tmp_text2 = ""
         End Try
         Try

@@ -16,7 +16,7 @@ Module Module_XML
             For _ii As Integer = 0 To _pom_s.Count - 1
                 ' Each field is a pair: item 0 becomes the tag name and item 1 its text.
                 _str = _str & "<" & (_pom(_i)(_ii))(0) & ">" & _
-                                  (_pom(_i)(_ii))(1) & _
+                                  System.Security.SecurityElement.Escape(CStr((_pom(_i)(_ii))(1))) & _
                                "</" & (_pom(_i)(_ii))(0) & ">" & Chr(13) + Chr(10)
             Next
 
@@ -28,7 +28,7 @@ Module Module_XML
                 For _iii As Integer = 1 To _pom_s3.Count - 1
                     ' Tags are named p1, p2 and so on by position, so item 0 is never written.
                     _str = _str & "<" & "p" & CStr(_iii) & ">" & _
-                                    (_pom_s3(_iii)) & _
+                                    System.Security.SecurityElement.Escape(CStr(_pom_s3(_iii))) & _
                                   "</" & "p" & _iii & ">" & Chr(13) + Chr(10)
                 Next
                 _str = _str & "</PozWykonanie>" & Chr(13) + Chr(10)
@@ -46,7 +46,7 @@ Module Module_XML
 
             _w.Close()
         Catch ex As Exception
-            Dim _s As String = ""
+            Komunikat("Czerwone", "ICO_Uwaga", "Uwaga", ex.Message, , "ICO_OK")
         End Try
 
     End Sub

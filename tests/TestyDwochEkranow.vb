@@ -22,6 +22,7 @@ Public Class TestyDwochEkranow
                     Assert.True(Czekaj(Function() em1.Visible And Not em2.Visible))
                     Assert.Equal({"Z002 Most", "(2/2)"}, {em1.Label_Zlecenie.Text, em1.Label_NRZlecenia.Text})
                     Assert.Equal("Z002 Most", em2.Label_Zlecenie.Text)
+                    Assert.True(karty(0).IsDisposed)
                     Assert.True(em1.Timer1.Enabled)
                     Assert.False(JKTimer.Enabled)
                 End Sub)

@@ -21,7 +21,9 @@ Public Class TestyJednegoEkranu
                     Assert.Equal("Kontrakt dla firmy ACME. Waga całkowita 1500kg. Technolog prowadzący: Nowak, Mistrz prowadzący: Kowalski" & vbCrLf & vbCrLf & "Spawanie konstrukcji hali.", okno.Label_OpisZlecenia.Text)
                     Assert.Equal(45, okno.ProgressBar1.Value)
 
+                    Dim stara = okno.FlowLayoutPanel111.Controls(0)
                     JKTimer_Tick(JKTimer, EventArgs.Empty)
+                    Assert.True(stara.IsDisposed)
                     Assert.Equal("(2/2)", okno.Label_NRZlecenia.Text)
                     Assert.Equal("-3 dni", okno.Label_DoKonca.Text)
                     Assert.Equal({"Anna Lakiernicy|1|40|16|24"}, Karty(okno.FlowLayoutPanel111))

@@ -36,7 +36,7 @@ Public Class TestyPrzebiegu
     <Fact>
     Public Sub Po_n_przebiegach_ekran_zdjec()
         NaWatku(Sub()
-                    Przygotuj(New Dictionary(Of String, String) From {{"Wyświetlaj zdjecia1 po n cyklach zleceń", "0"}})
+                    Dim folder = Przygotuj(New Dictionary(Of String, String) From {{"Wyświetlaj zdjecia1 po n cyklach zleceń", "0"}})
                     Global.JK_Pokaz_Zlecen.My.MyProject.Forms.Form_PokazZlecen.Show()
                     Dim obrazy As New List(Of String)
                     Dim ostatni As Image = Nothing
@@ -51,10 +51,15 @@ Public Class TestyPrzebiegu
                                            End Sub
                     zegar.Start()
                     Przebieg(2)
-                    zegar.Stop()
                     Assert.Equal({"obraz1.png 8", "brak.png 16", "imi_" & Format(Now, "ddMM") & ".jpg 8"}, obrazy)
                     Assert.Equal(0, _zdjecia1_cykl)
                     Assert.False(Application.OpenForms.OfType(Of Form_zdjecia1).Any(Function(z) z.Visible))
+
+                    File.WriteAllText(folder & "ekrany.txt", "obraz1.png;1" & vbLf)
+                    obrazy.Clear()
+                    Przebieg(2)
+                    zegar.Stop()
+                    Assert.Equal({"obraz1.png 8", "imi_" & Format(Now, "ddMM") & ".jpg 8"}, obrazy)
                 End Sub)
     End Sub
 
