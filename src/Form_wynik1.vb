@@ -15,6 +15,9 @@ Public Class Form_wynik1
 
     Private Sub Form_wynik1_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         If Not Visible Then Exit Sub
+        For i = FlowLayoutPanel1.Controls.Count - 1 To 0 Step -1
+            FlowLayoutPanel1.Controls(i).Dispose()
+        Next
         FlowLayoutPanel1.Controls.Clear()
         For Each pozycja In Wiersze()
             FlowLayoutPanel1.Controls.Add(Wiersz(pozycja(0), pozycja(1), Kolor_Progu(pozycja(1))))
