@@ -51,10 +51,10 @@ Partial Module Module1
         ' If no _zlecenie row carries this order number, this stays a bare Object. Indexing it
         ' then throws inside the Try blocks below, which show zeros and a description without the
         ' contract header.
-        Dim dane_Now_stary As New Object 'wszytkie dane z NOW Zlecenia
-        For Each dane_Now In _zlecenie
-            If dane_Now(0) = jednoZLecenie Then
-                dane_Now_stary = dane_Now
+        Dim dane_zlecenie As New Object 'wszytkie dane z NOW Zlecenia
+        For Each wiersz_zlecenia In _zlecenie
+            If wiersz_zlecenia(0) = jednoZLecenie Then
+                dane_zlecenie = wiersz_zlecenia
 
                 Exit For
             End If
@@ -66,26 +66,25 @@ Partial Module Module1
             Try
                 ' Field 8 is divided by field 4 and rounded half away from zero: 12000 at 60 gives
                 ' 200 h.
-                Form_PokazZlecen.Label_KRobocizny.Text = Format(Math.Round((CDbl(dane_Now_stary(8)) / CDbl(dane_Now_stary(4))), 0, MidpointRounding.AwayFromZero), "# ### ##0") & " h x " & CDbl(dane_Now_stary(4)) & " zł = " & Format(CDbl(dane_Now_stary(8)), "# ### ##0")
-                Form_PokazZlecen.Label_KObcych.Text = Format(CDbl(dane_Now_stary(7)), "# ### ##0")
-                Form_PokazZlecen.Label_KMaterialow.Text = Format(CDbl(dane_Now_stary(6)), "# ### ##0")
-                Form_PokazZlecen.Label_Godzina.Text = Format(CDbl(dane_Now_stary(4)), "# ### ##0")
+                Form_PokazZlecen.Label_KRobocizny.Text = Format(Math.Round((CDbl(dane_zlecenie(8)) / CDbl(dane_zlecenie(4))), 0, MidpointRounding.AwayFromZero), "# ### ##0") & " h x " & CDbl(dane_zlecenie(4)) & " zł = " & Format(CDbl(dane_zlecenie(8)), "# ### ##0")
+                Form_PokazZlecen.Label_KObcych.Text = Format(CDbl(dane_zlecenie(7)), "# ### ##0")
+                Form_PokazZlecen.Label_KMaterialow.Text = Format(CDbl(dane_zlecenie(6)), "# ### ##0")
+                Form_PokazZlecen.Label_Godzina.Text = Format(CDbl(dane_zlecenie(4)), "# ### ##0")
                 ' The deadline text is taken as dd.mm.yyyy by position (day 1-2, month 4-5, year
                 ' 7-10) and rebuilt as yyyy-mm-dd before the implicit conversion to Date. Any
                 ' other layout throws and lands in the Catch.
-                Dim DataPoprawna As Date = Mid(dane_Now_stary(2).ToString.Trim, 7, 4) & "-" & Mid(dane_Now_stary(2).ToString.Trim, 4, 2) & "-" & Mid(dane_Now_stary(2).ToString.Trim, 1, 2)
-                ' Interval 4 is DateInterval.Day. The count turns negative once the deadline has
-                ' passed.
+                Dim DataPoprawna As Date = Mid(dane_zlecenie(2).ToString.Trim, 7, 4) & "-" & Mid(dane_zlecenie(2).ToString.Trim, 4, 2) & "-" & Mid(dane_zlecenie(2).ToString.Trim, 1, 2)
+                ' The count turns negative once the deadline has passed.
                 Form_PokazZlecen.Label_DoKonca.Text = Format(DateDiff(DateInterval.Day, Now.Date, DataPoprawna), "####0") & " dni" 'Termin realizacji
-                Form_PokazZlecen.Label_Termin.Text = dane_Now_stary(2).ToString.Trim
-                Form_PokazZlecen.Label_Zlecenie.Text = jednoZLecenie & " " & dane_Now_stary(1).ToString.Trim
+                Form_PokazZlecen.Label_Termin.Text = dane_zlecenie(2).ToString.Trim
+                Form_PokazZlecen.Label_Zlecenie.Text = jednoZLecenie & " " & dane_zlecenie(1).ToString.Trim
                 Form_PokazZlecen.Label_NRZlecenia.Text = "(" & _aktualneNR + 1 & "/" & _aktualne.Count & ")"
 
-                Form_PokazZlecen.Label_Procent.Text = "Zysk firmy " & Format(CDbl(dane_Now_stary(9)), "##0") & "%:"
+                Form_PokazZlecen.Label_Procent.Text = "Zysk firmy " & Format(CDbl(dane_zlecenie(9)), "##0") & "%:"
                 ' Profit is field 9 percent of fields 6 + 7 + 8. For example, 20% of 10000 + 2000
                 ' + 12000 = 4800, and the total below is 24000 + 4800 = 28800.
-                Form_PokazZlecen.Label_Zysk.Text = Format((((dane_Now_stary(9) / 100) * ((CDbl(dane_Now_stary(6)) + CDbl(dane_Now_stary(7))) + CDbl(dane_Now_stary(8))))), "# ### ##0")
-                Form_PokazZlecen.Label_Razem.Text = Format((CDbl(dane_Now_stary(6)) + CDbl(dane_Now_stary(7))) + ((dane_Now_stary(9) / 100) * ((CDbl(dane_Now_stary(6)) + CDbl(dane_Now_stary(7))) + CDbl(dane_Now_stary(8)))) + CDbl(dane_Now_stary(8)), "# ### ##0 zł")
+                Form_PokazZlecen.Label_Zysk.Text = Format((((dane_zlecenie(9) / 100) * ((CDbl(dane_zlecenie(6)) + CDbl(dane_zlecenie(7))) + CDbl(dane_zlecenie(8))))), "# ### ##0")
+                Form_PokazZlecen.Label_Razem.Text = Format((CDbl(dane_zlecenie(6)) + CDbl(dane_zlecenie(7))) + ((dane_zlecenie(9) / 100) * ((CDbl(dane_zlecenie(6)) + CDbl(dane_zlecenie(7))) + CDbl(dane_zlecenie(8)))) + CDbl(dane_zlecenie(8)), "# ### ##0 zł")
             Catch ex As Exception
                 ' After this Catch, Label_Godzina reads "0", and the card and totals code below
                 ' still divides by it.
@@ -111,28 +110,28 @@ Partial Module Module1
                     Form_PokazZlecen.FlowLayoutPanel111.Controls(i).Dispose()
                 Next
                 Form_PokazZlecen.FlowLayoutPanel111.Controls.Clear()
-                Dim razem_kMaterialow As Double = 0 'Napiały o zaokragleniu => napiały_kMaterialow & napiały_bez_kMaterialow 
-                Dim razem_bezMateriał As Double = 0
-                Dim zaokraglone_calosc As Double = 0
-                Dim zaokraglone_braki As Double = 0
+                Dim Suma_Wynik As Double = 0
+                Dim Suma_Zadane As Double = 0
+                Dim Suma_Przepr As Double = 0
+                Dim Suma_Godzin As Double = 0
                 ' "TAK" merges all rows of one worker into a single card, built after the loop.
                 ' Otherwise every matching _wydanie row gets its own card.
-                Dim wysokosci_controlow As Boolean = JK_Biblioteka_1.JK_Rejestry.Rejestr_Odczytaj("Czy łączyć karty dla zlecenia <tak/nie>").ToString.ToUpper = "TAK"
+                Dim Czy_Laczyc_karty As Boolean = JK_Biblioteka_1.JK_Rejestry.Rejestr_Odczytaj("Czy łączyć karty dla zlecenia <tak/nie>").ToString.ToUpper = "TAK"
                 'Tworzenie podsumowania wszytkich ludzi pracujących nad zleceniem
                 Dim ktoposumowaniePracownikow As New ArrayList
                 For Each dane_wydanie As Object() In _wydanie
                     'Dla danego Zlecenia
                     If dane_wydanie(0) = jednoZLecenie Then
-                        'Dla danego nieobecnego.
-                        If Not wysokosci_controlow Then
+                        'Karta dla każdego wiersza
+                        If Not Czy_Laczyc_karty Then
                             ' One card is made per _wydanie row, so a worker with several rows
                             ' gets several cards.
-                            Dim niepokazujabsecPosumowanie As New UserControl1
-                            niepokazujabsecPosumowanie.Label_Wykonawca.Text = dane_wydanie(3).Trim
-                            Dim bezbrygady_kto As String = "!!! Brak brygady !!!"
-                            For Each kto_Brak As Object() In _brygady
-                                If kto_Brak(0) = dane_wydanie(3) Then
-                                    bezbrygady_kto = kto_Brak(1).Trim
+                            Dim karta As New UserControl1
+                            karta.Label_Wykonawca.Text = dane_wydanie(3).Trim
+                            Dim brygada As String = "!!! Brak brygady !!!"
+                            For Each dane_brygady As Object() In _brygady
+                                If dane_brygady(0) = dane_wydanie(3) Then
+                                    brygada = dane_brygady(1).Trim
                                     'Rozliczenie w rozbiciu Jak suma dla danego zlecenia/brygady/kto
                                     For Each dane_rozliczenie As Object() In _rozlicz
                                         If dane_rozliczenie(0) = jednoZLecenie And dane_rozliczenie(1) = dane_wydanie(1) And dane_rozliczenie(2) = dane_wydanie(2) Then
@@ -144,38 +143,38 @@ Partial Module Module1
                                             ' even: 12.5 gives 12, 13.5 gives 14.
                                             If JK_Biblioteka_1.JK_Rejestry.Rejestr_Odczytaj("Czy zaokrąglać <tak/nie>").ToString.ToUpper.Trim = "TAK" Then
                                                 'Zaokrąglanie w każdym składniku ewidencji
-                                                niepokazujabsecPosumowanie.Label_Zadane.Text = Format(Math.Round(CDbl(dane_rozliczenie(3)) * CDbl(dane_Now_stary(3)), 0), "######0")
-                                                niepokazujabsecPosumowanie.Label_Przepr.Text = Format(Math.Round(CDbl(dane_rozliczenie(4)) * CDbl(dane_Now_stary(5)), 0), "######0")
-                                                niepokazujabsecPosumowanie.Label_Wynik.Text = Format(Math.Round(CDbl(dane_rozliczenie(3)) * CDbl(dane_Now_stary(3)), 0) - Math.Round(CDbl(dane_rozliczenie(4)) * CDbl(dane_Now_stary(5)), 0), "######0")
+                                                karta.Label_Zadane.Text = Format(Math.Round(CDbl(dane_rozliczenie(3)) * CDbl(dane_zlecenie(3)), 0), "######0")
+                                                karta.Label_Przepr.Text = Format(Math.Round(CDbl(dane_rozliczenie(4)) * CDbl(dane_zlecenie(5)), 0), "######0")
+                                                karta.Label_Wynik.Text = Format(Math.Round(CDbl(dane_rozliczenie(3)) * CDbl(dane_zlecenie(3)), 0) - Math.Round(CDbl(dane_rozliczenie(4)) * CDbl(dane_zlecenie(5)), 0), "######0")
                                                 ' The divisor is the hourly rate read back from
                                                 ' Label_Godzina. That is the whole number the "# ###
-                                                ' ##0" format produced, not dane_Now_stary(4)
+                                                ' ##0" format produced, not dane_zlecenie(4)
                                                 ' itself.
-                                                niepokazujabsecPosumowanie.Label_Godziny.Text = Format(Math.Round(Math.Round(CDbl(dane_rozliczenie(3)) * CDbl(dane_Now_stary(3)), 0) / CDbl(Form_PokazZlecen.Label_Godzina.Text), 0), "######0")
-                                                razem_kMaterialow = razem_kMaterialow + (Math.Round(CDbl(dane_rozliczenie(3)) * CDbl(dane_Now_stary(3)), 0) - Math.Round(CDbl(dane_rozliczenie(4)) * CDbl(dane_Now_stary(5)), 0))
-                                                razem_bezMateriał = razem_bezMateriał + Math.Round(CDbl(dane_rozliczenie(3)) * CDbl(dane_Now_stary(3)), 0)
-                                                zaokraglone_calosc = zaokraglone_calosc + Math.Round(CDbl(dane_rozliczenie(4)) * CDbl(dane_Now_stary(5)), 0)
-                                                zaokraglone_braki = zaokraglone_braki + CDbl(niepokazujabsecPosumowanie.Label_Wynik.Text)
+                                                karta.Label_Godziny.Text = Format(Math.Round(Math.Round(CDbl(dane_rozliczenie(3)) * CDbl(dane_zlecenie(3)), 0) / CDbl(Form_PokazZlecen.Label_Godzina.Text), 0), "######0")
+                                                Suma_Wynik = Suma_Wynik + (Math.Round(CDbl(dane_rozliczenie(3)) * CDbl(dane_zlecenie(3)), 0) - Math.Round(CDbl(dane_rozliczenie(4)) * CDbl(dane_zlecenie(5)), 0))
+                                                Suma_Zadane = Suma_Zadane + Math.Round(CDbl(dane_rozliczenie(3)) * CDbl(dane_zlecenie(3)), 0)
+                                                Suma_Przepr = Suma_Przepr + Math.Round(CDbl(dane_rozliczenie(4)) * CDbl(dane_zlecenie(5)), 0)
+                                                Suma_Godzin = Suma_Godzin + CDbl(karta.Label_Wynik.Text)
                                             Else
                                                 'Słynna poprawka
-                                                niepokazujabsecPosumowanie.Label_Zadane.Text = Format(CDbl(dane_rozliczenie(3)) * CDbl(dane_Now_stary(3)), "####0.000")
-                                                niepokazujabsecPosumowanie.Label_Przepr.Text = Format(CDbl(dane_rozliczenie(4)) * CDbl(dane_Now_stary(5)), "####0.000")
-                                                niepokazujabsecPosumowanie.Label_Wynik.Text = Format(CDbl(dane_rozliczenie(3)) * CDbl(dane_Now_stary(3)) - CDbl(dane_rozliczenie(4)) * CDbl(dane_Now_stary(5)), "####0.000")
-                                                niepokazujabsecPosumowanie.Label_Godziny.Text = Format(Math.Round(Math.Round(CDbl(dane_rozliczenie(3)) * CDbl(dane_Now_stary(3)), 0) / CDbl(Form_PokazZlecen.Label_Godzina.Text), 4), "####0.000")
-                                                razem_kMaterialow = razem_kMaterialow + (CDbl(dane_rozliczenie(3)) * CDbl(dane_Now_stary(3)) - CDbl(dane_rozliczenie(4)) * CDbl(dane_Now_stary(5)))
-                                                razem_bezMateriał = razem_bezMateriał + CDbl(dane_rozliczenie(3)) * CDbl(dane_Now_stary(3))
-                                                zaokraglone_calosc = zaokraglone_calosc + CDbl(dane_rozliczenie(4)) * CDbl(dane_Now_stary(5))
-                                                zaokraglone_braki = zaokraglone_braki + CDbl(niepokazujabsecPosumowanie.Label_Godziny.Text)
+                                                karta.Label_Zadane.Text = Format(CDbl(dane_rozliczenie(3)) * CDbl(dane_zlecenie(3)), "####0.000")
+                                                karta.Label_Przepr.Text = Format(CDbl(dane_rozliczenie(4)) * CDbl(dane_zlecenie(5)), "####0.000")
+                                                karta.Label_Wynik.Text = Format(CDbl(dane_rozliczenie(3)) * CDbl(dane_zlecenie(3)) - CDbl(dane_rozliczenie(4)) * CDbl(dane_zlecenie(5)), "####0.000")
+                                                karta.Label_Godziny.Text = Format(Math.Round(Math.Round(CDbl(dane_rozliczenie(3)) * CDbl(dane_zlecenie(3)), 0) / CDbl(Form_PokazZlecen.Label_Godzina.Text), 4), "####0.000")
+                                                Suma_Wynik = Suma_Wynik + (CDbl(dane_rozliczenie(3)) * CDbl(dane_zlecenie(3)) - CDbl(dane_rozliczenie(4)) * CDbl(dane_zlecenie(5)))
+                                                Suma_Zadane = Suma_Zadane + CDbl(dane_rozliczenie(3)) * CDbl(dane_zlecenie(3))
+                                                Suma_Przepr = Suma_Przepr + CDbl(dane_rozliczenie(4)) * CDbl(dane_zlecenie(5))
+                                                Suma_Godzin = Suma_Godzin + CDbl(karta.Label_Godziny.Text)
                                             End If
                                             ' The loss test uses the unrounded products in both
                                             ' modes. With rounding on, a card can read 0 and still
                                             ' turn red: planned 10.4 and done 10.45 both round to
                                             ' 10, but 10.4 - 10.45 < 0.
-                                            If CDbl(dane_rozliczenie(3)) * CDbl(dane_Now_stary(3)) - CDbl(dane_rozliczenie(4)) * CDbl(dane_Now_stary(5)) < 0 Then
-                                                niepokazujabsecPosumowanie.Label_Przepr.ForeColor = Color.Red
-                                                niepokazujabsecPosumowanie.Label_Wykonawca.ForeColor = Color.Red
-                                                niepokazujabsecPosumowanie.Label_Wynik.ForeColor = Color.Red
-                                                niepokazujabsecPosumowanie.Label_Zadane.ForeColor = Color.Red
+                                            If CDbl(dane_rozliczenie(3)) * CDbl(dane_zlecenie(3)) - CDbl(dane_rozliczenie(4)) * CDbl(dane_zlecenie(5)) < 0 Then
+                                                karta.Label_Przepr.ForeColor = Color.Red
+                                                karta.Label_Wykonawca.ForeColor = Color.Red
+                                                karta.Label_Wynik.ForeColor = Color.Red
+                                                karta.Label_Zadane.ForeColor = Color.Red
                                             End If
                                             Exit For
                                         End If
@@ -183,12 +182,11 @@ Partial Module Module1
                                     Exit For
                                 End If
                             Next
-                            niepokazujabsecPosumowanie.Label_Wykonawca.Text = niepokazujabsecPosumowanie.Label_Wykonawca.Text & " " & bezbrygady_kto
-                            niepokazujabsecPosumowanie.Width = 609
-                            Form_PokazZlecen.FlowLayoutPanel111.Controls.Add(niepokazujabsecPosumowanie)
+                            karta.Label_Wykonawca.Text = karta.Label_Wykonawca.Text & " " & brygada
+                            karta.Width = 609
+                            Form_PokazZlecen.FlowLayoutPanel111.Controls.Add(karta)
                         Else
-                            'Dla wysokosci Controlow
-                            'nowa Dodaję wszystkie stałe lub sprawdzam wyskosc
+                            'Karty łączone dla pracownika
                             Dim nowa As Boolean = True
                             ' Rows are keyed by order and worker. The order always equals
                             ' jednoZLecenie here, so this groups by worker.
@@ -199,44 +197,44 @@ Partial Module Module1
                                 End If
                             Next
                             'Szukam brygady do pracownika
-                            Dim bezbrygady_kto As String = "!!! Brak Brygady !!!"
+                            Dim brygada As String = "!!! Brak Brygady !!!"
                             ' Here the brigade lookup is independent of the sums, so a worker
                             ' without a brigade still has their _rozlicz rows counted.
-                            For Each kto_Brak In _brygady
-                                If kto_Brak(0) = dane_wydanie(3) Then
-                                    bezbrygady_kto = kto_Brak(1)
+                            For Each dane_brygady In _brygady
+                                If dane_brygady(0) = dane_wydanie(3) Then
+                                    brygada = dane_brygady(1)
                                     Exit For
                                 End If
                             Next
-                            Dim zaokraglone_brak As Double = 0
-                            Dim zaokraglone_wykonane As Double = 0
-                            Dim zaokraglone_godziny As Double = 0
+                            Dim Zadane_pracownika As Double = 0
+                            Dim Przepr_pracownika As Double = 0
+                            Dim Godziny_pracownika As Double = 0
                             ' Unlike the per-row cards, every matching _rozlicz row is added up.
                             For Each dane_rozliczenie As Object() In _rozlicz
                                 If dane_rozliczenie(0) = jednoZLecenie And dane_rozliczenie(1) = dane_wydanie(1) And dane_rozliczenie(2) = dane_wydanie(2) Then
                                     If JK_Biblioteka_1.JK_Rejestry.Rejestr_Odczytaj("Czy zaokrąglać <tak/nie>").ToString.ToUpper.Trim = "TAK" Then
-                                        zaokraglone_brak = zaokraglone_brak + Math.Round(CDbl(dane_rozliczenie(3)) * CDbl(dane_Now_stary(3)), 0)
-                                        zaokraglone_wykonane = zaokraglone_wykonane + Math.Round(CDbl(dane_rozliczenie(4)) * CDbl(dane_Now_stary(5)), 0)
-                                        zaokraglone_godziny = zaokraglone_godziny + Math.Round(CDbl(zaokraglone_brak / Form_PokazZlecen.Label_Godzina.Text), 0)
+                                        Zadane_pracownika = Zadane_pracownika + Math.Round(CDbl(dane_rozliczenie(3)) * CDbl(dane_zlecenie(3)), 0)
+                                        Przepr_pracownika = Przepr_pracownika + Math.Round(CDbl(dane_rozliczenie(4)) * CDbl(dane_zlecenie(5)), 0)
+                                        Godziny_pracownika = Godziny_pracownika + Math.Round(CDbl(Zadane_pracownika / Form_PokazZlecen.Label_Godzina.Text), 0)
                                     Else
-                                        zaokraglone_brak = zaokraglone_brak + CDbl(dane_rozliczenie(3)) * CDbl(dane_Now_stary(3))
-                                        zaokraglone_wykonane = zaokraglone_wykonane + CDbl(dane_rozliczenie(4)) * CDbl(dane_Now_stary(5))
-                                        zaokraglone_godziny = zaokraglone_godziny + CDbl(zaokraglone_brak / Form_PokazZlecen.Label_Godzina.Text)
+                                        Zadane_pracownika = Zadane_pracownika + CDbl(dane_rozliczenie(3)) * CDbl(dane_zlecenie(3))
+                                        Przepr_pracownika = Przepr_pracownika + CDbl(dane_rozliczenie(4)) * CDbl(dane_zlecenie(5))
+                                        Godziny_pracownika = Godziny_pracownika + CDbl(Zadane_pracownika / Form_PokazZlecen.Label_Godzina.Text)
                                     End If
                                 End If
                             Next
-                            razem_kMaterialow = razem_kMaterialow + ((zaokraglone_brak - zaokraglone_wykonane))
-                            razem_bezMateriał = razem_bezMateriał + (zaokraglone_brak)
-                            zaokraglone_calosc = zaokraglone_calosc + (zaokraglone_wykonane)
+                            Suma_Wynik = Suma_Wynik + ((Zadane_pracownika - Przepr_pracownika))
+                            Suma_Zadane = Suma_Zadane + (Zadane_pracownika)
+                            Suma_Przepr = Suma_Przepr + (Przepr_pracownika)
                             If nowa = True Then
                                 ' The entry layout is order, worker, brigade, planned sum, done
                                 ' sum. Later code reads the entries by these indices.
-                                ktoposumowaniePracownikow.Add({dane_wydanie(0), dane_wydanie(3), bezbrygady_kto, zaokraglone_brak, zaokraglone_wykonane})
+                                ktoposumowaniePracownikow.Add({dane_wydanie(0), dane_wydanie(3), brygada, Zadane_pracownika, Przepr_pracownika})
                             Else
                                 For Each kto In ktoposumowaniePracownikow
                                     If kto(0) = dane_wydanie(0) And kto(1) = dane_wydanie(3) Then
-                                        kto(3) = kto(3) + zaokraglone_brak
-                                        kto(4) = kto(4) + zaokraglone_wykonane
+                                        kto(3) = kto(3) + Zadane_pracownika
+                                        kto(4) = kto(4) + Przepr_pracownika
                                         Exit For
                                     End If
                                 Next
@@ -246,46 +244,46 @@ Partial Module Module1
                     ' The total labels are rewritten after every _wydanie row, including rows of
                     ' other orders, so the last pass leaves the full totals.
                     If JK_Biblioteka_1.JK_Rejestry.Rejestr_Odczytaj("Czy zaokrąglać <tak/nie>").ToString.ToUpper.Trim = "TAK" Then
-                        Form_PokazZlecen.Label_Razem1.Text = Format(razem_kMaterialow, "######0")
-                        Form_PokazZlecen.Label_Razem11.Text = Format(razem_bezMateriał, "######0")
-                        Form_PokazZlecen.Label_Razem111.Text = Format(zaokraglone_calosc, "######0")
+                        Form_PokazZlecen.Label_Razem1.Text = Format(Suma_Wynik, "######0")
+                        Form_PokazZlecen.Label_Razem11.Text = Format(Suma_Zadane, "######0")
+                        Form_PokazZlecen.Label_Razem111.Text = Format(Suma_Przepr, "######0")
                         ' The hours total is the planned total divided by the rate and rounded:
                         ' 180 at 60 gives 3.
                         Form_PokazZlecen.Label_Razem1111.Text = Format(Math.Round(CDbl(Form_PokazZlecen.Label_Razem11.Text) / CDbl(Form_PokazZlecen.Label_Godzina.Text), 0), "######0")
                     Else
-                        Form_PokazZlecen.Label_Razem1.Text = Format(razem_kMaterialow, "####0.000")
-                        Form_PokazZlecen.Label_Razem11.Text = Format(razem_bezMateriał, "####0.000")
-                        Form_PokazZlecen.Label_Razem111.Text = Format(zaokraglone_calosc, "####0.000")
-                        Form_PokazZlecen.Label_Razem1111.Text = Format(zaokraglone_braki, "####0.000")
+                        Form_PokazZlecen.Label_Razem1.Text = Format(Suma_Wynik, "####0.000")
+                        Form_PokazZlecen.Label_Razem11.Text = Format(Suma_Zadane, "####0.000")
+                        Form_PokazZlecen.Label_Razem111.Text = Format(Suma_Przepr, "####0.000")
+                        Form_PokazZlecen.Label_Razem1111.Text = Format(Suma_Godzin, "####0.000")
                     End If
                 Next
-                If wysokosci_controlow Then
-                    'dla Ilosci controlow
+                If Czy_Laczyc_karty Then
+                    'Karty łączone dla pracownika
                     Form_PokazZlecen.Label_Razem1111.Text = "0"
                     For Each kto In ktoposumowaniePracownikow
-                        Dim niepokazujabsecPosumowanie As New UserControl1
-                        niepokazujabsecPosumowanie.Label_Wykonawca.Text = kto(1).Trim & " " & kto(2).Trim
-                        niepokazujabsecPosumowanie.Label_Zadane.Text = kto(3)
-                        niepokazujabsecPosumowanie.Label_Przepr.Text = kto(4)
-                        niepokazujabsecPosumowanie.Label_Wynik.Text = kto(3) - kto(4)
-                        niepokazujabsecPosumowanie.Label_Godziny.Text = Format(Math.Round(kto(3) / CDbl(Form_PokazZlecen.Label_Godzina.Text), 0), "######0")
+                        Dim karta As New UserControl1
+                        karta.Label_Wykonawca.Text = kto(1).Trim & " " & kto(2).Trim
+                        karta.Label_Zadane.Text = kto(3)
+                        karta.Label_Przepr.Text = kto(4)
+                        karta.Label_Wynik.Text = kto(3) - kto(4)
+                        karta.Label_Godziny.Text = Format(Math.Round(kto(3) / CDbl(Form_PokazZlecen.Label_Godzina.Text), 0), "######0")
                         If JK_Biblioteka_1.JK_Rejestry.Rejestr_Odczytaj("Czy zaokrąglać <tak/nie>").ToString.ToUpper.Trim = "TAK" Then
                             Form_PokazZlecen.Label_Razem1111.Text = CDbl(Form_PokazZlecen.Label_Razem1111.Text) + CDbl(Format(CDbl(Format(Math.Round(((kto(3)) / CDbl(Form_PokazZlecen.Label_Godzina.Text)), 0), "######0")), "######0"))
                         Else
                             Form_PokazZlecen.Label_Razem1111.Text = CDbl(Form_PokazZlecen.Label_Razem1111.Text) + CDbl(Format(CDbl(Format(Math.Round(((kto(3)) / CDbl(Form_PokazZlecen.Label_Godzina.Text)), 0), "####0.000")), "####0.000"))
                         End If
-                        razem_kMaterialow = razem_kMaterialow + (kto(3) - kto(4))
-                        razem_bezMateriał = razem_bezMateriał + (kto(3))
-                        zaokraglone_calosc = zaokraglone_calosc + (kto(4))
+                        Suma_Wynik = Suma_Wynik + (kto(3) - kto(4))
+                        Suma_Zadane = Suma_Zadane + (kto(3))
+                        Suma_Przepr = Suma_Przepr + (kto(4))
                         If (kto(3) - kto(4)) < 0 Then
-                            niepokazujabsecPosumowanie.Label_Przepr.ForeColor = Color.Red
-                            niepokazujabsecPosumowanie.Label_Wykonawca.ForeColor = Color.Red
-                            niepokazujabsecPosumowanie.Label_Wynik.ForeColor = Color.Red
-                            niepokazujabsecPosumowanie.Label_Zadane.ForeColor = Color.Red
-                            niepokazujabsecPosumowanie.Label_Godziny.ForeColor = Color.Red
+                            karta.Label_Przepr.ForeColor = Color.Red
+                            karta.Label_Wykonawca.ForeColor = Color.Red
+                            karta.Label_Wynik.ForeColor = Color.Red
+                            karta.Label_Zadane.ForeColor = Color.Red
+                            karta.Label_Godziny.ForeColor = Color.Red
                         End If
-                        niepokazujabsecPosumowanie.Width = 609
-                        Form_PokazZlecen.FlowLayoutPanel111.Controls.Add(niepokazujabsecPosumowanie)
+                        karta.Width = 609
+                        Form_PokazZlecen.FlowLayoutPanel111.Controls.Add(karta)
                     Next
                 End If
             Catch ex As Exception
@@ -305,18 +303,17 @@ Partial Module Module1
             Dim tekstKontraktu As String = ""
             Try
                 ' If the row lacks fields 10 to 13, the Catch keeps the file text alone.
-                tekstKontraktu = "Kontrakt dla firmy " & dane_Now_stary(10) & ". Waga całkowita " & dane_Now_stary(11) & "kg. Technolog prowadzący: " & dane_Now_stary(12) & ", Mistrz prowadzący: " & dane_Now_stary(13)
+                tekstKontraktu = "Kontrakt dla firmy " & dane_zlecenie(10) & ". Waga całkowita " & dane_zlecenie(11) & "kg. Technolog prowadzący: " & dane_zlecenie(12) & ", Mistrz prowadzący: " & dane_zlecenie(13)
                 opisZlecenia = tekstKontraktu & vbCrLf & vbCrLf & opisZlecenia
             Catch ex As Exception
-                Dim procentDoNowego As Object = 0
             End Try
             ' Resetting first means an order with no _zaawans row shows an empty bar. The first
             ' matching row wins. A value outside the bar's Minimum..Maximum makes the setter
             ' throw, and nothing here catches it.
             Form_PokazZlecen.ProgressBar1.Value = 0
-            For Each dataa In _zaawans
-                If dataa(0) = jednoZLecenie Then
-                    Form_PokazZlecen.ProgressBar1.Value = dataa(1)
+            For Each dane_zaawans In _zaawans
+                If dane_zaawans(0) = jednoZLecenie Then
+                    Form_PokazZlecen.ProgressBar1.Value = dane_zaawans(1)
                     Exit For
                 End If
             Next
@@ -331,24 +328,24 @@ Partial Module Module1
             Form_PokazZlecen2Em2.Timer2.Enabled = False
             Form_PokazZlecen2Em2.Timer3.Enabled = False
             Try
-                Form_PokazZlecen2Em1.Label_KRobocizny.Text = Format(Math.Round((CDbl(dane_Now_stary(8)) / CDbl(dane_Now_stary(4))), 0, MidpointRounding.AwayFromZero), "# ### ##0") & " h x " & CDbl(dane_Now_stary(4)) & " zł = " & Format(CDbl(dane_Now_stary(8)), "# ### ##0")
-                Form_PokazZlecen2Em1.Label_KObcych.Text = Format(CDbl(dane_Now_stary(7)), "# ### ##0")
-                Form_PokazZlecen2Em1.Label_KMaterialow.Text = Format(CDbl(dane_Now_stary(6)), "# ### ##0")
-                Form_PokazZlecen2Em1.Label_Godzina.Text = Format(CDbl(dane_Now_stary(4)), "# ### ##0")
+                Form_PokazZlecen2Em1.Label_KRobocizny.Text = Format(Math.Round((CDbl(dane_zlecenie(8)) / CDbl(dane_zlecenie(4))), 0, MidpointRounding.AwayFromZero), "# ### ##0") & " h x " & CDbl(dane_zlecenie(4)) & " zł = " & Format(CDbl(dane_zlecenie(8)), "# ### ##0")
+                Form_PokazZlecen2Em1.Label_KObcych.Text = Format(CDbl(dane_zlecenie(7)), "# ### ##0")
+                Form_PokazZlecen2Em1.Label_KMaterialow.Text = Format(CDbl(dane_zlecenie(6)), "# ### ##0")
+                Form_PokazZlecen2Em1.Label_Godzina.Text = Format(CDbl(dane_zlecenie(4)), "# ### ##0")
 
-                Dim DataPoprawna As Date = Mid(dane_Now_stary(2).ToString.Trim, 7, 4) & "-" & Mid(dane_Now_stary(2).ToString.Trim, 4, 2) & "-" & Mid(dane_Now_stary(2).ToString.Trim, 1, 2)
+                Dim DataPoprawna As Date = Mid(dane_zlecenie(2).ToString.Trim, 7, 4) & "-" & Mid(dane_zlecenie(2).ToString.Trim, 4, 2) & "-" & Mid(dane_zlecenie(2).ToString.Trim, 1, 2)
                 Form_PokazZlecen2Em1.Label_DoKonca.Text = Format(DateDiff(DateInterval.Day, Now.Date, DataPoprawna), "####0") & " dni"
-                Form_PokazZlecen2Em1.Label_Termin.Text = dane_Now_stary(2).ToString.Trim
-                Form_PokazZlecen2Em1.Label_Zlecenie.Text = jednoZLecenie.ToString.Trim & " " & dane_Now_stary(1).ToString.Trim
+                Form_PokazZlecen2Em1.Label_Termin.Text = dane_zlecenie(2).ToString.Trim
+                Form_PokazZlecen2Em1.Label_Zlecenie.Text = jednoZLecenie.ToString.Trim & " " & dane_zlecenie(1).ToString.Trim
                 ' The order name and counter go to both screens so they always show the same
                 ' order.
-                Form_PokazZlecen2Em2.Label_Zlecenie.Text = jednoZLecenie.ToString.Trim & " " & dane_Now_stary(1).ToString.Trim
+                Form_PokazZlecen2Em2.Label_Zlecenie.Text = jednoZLecenie.ToString.Trim & " " & dane_zlecenie(1).ToString.Trim
                 Form_PokazZlecen2Em1.Label_NRZlecenia.Text = "(" & _aktualneNR + 1 & "/" & _aktualne.Count & ")"
                 Form_PokazZlecen2Em2.Label_NRZlecenia.Text = "(" & _aktualneNR + 1 & "/" & _aktualne.Count & ")"
                 'Tu prym wiedzie cena kosztów: 
-                Form_PokazZlecen2Em1.Label_Procent.Text = "Zysk firmy " & Format(CDbl(dane_Now_stary(9)), "##0") & "%:"
-                Form_PokazZlecen2Em1.Label_Zysk.Text = Format((((dane_Now_stary(9) / 100) * ((CDbl(dane_Now_stary(6)) + CDbl(dane_Now_stary(7))) + CDbl(dane_Now_stary(8))))), "# ### ##0")
-                Form_PokazZlecen2Em1.Label_Razem.Text = Format((CDbl(dane_Now_stary(6)) + CDbl(dane_Now_stary(7))) + ((dane_Now_stary(9) / 100) * ((CDbl(dane_Now_stary(6)) + CDbl(dane_Now_stary(7))) + CDbl(dane_Now_stary(8)))) + CDbl(dane_Now_stary(8)), "# ### ##0 zł")
+                Form_PokazZlecen2Em1.Label_Procent.Text = "Zysk firmy " & Format(CDbl(dane_zlecenie(9)), "##0") & "%:"
+                Form_PokazZlecen2Em1.Label_Zysk.Text = Format((((dane_zlecenie(9) / 100) * ((CDbl(dane_zlecenie(6)) + CDbl(dane_zlecenie(7))) + CDbl(dane_zlecenie(8))))), "# ### ##0")
+                Form_PokazZlecen2Em1.Label_Razem.Text = Format((CDbl(dane_zlecenie(6)) + CDbl(dane_zlecenie(7))) + ((dane_zlecenie(9) / 100) * ((CDbl(dane_zlecenie(6)) + CDbl(dane_zlecenie(7))) + CDbl(dane_zlecenie(8)))) + CDbl(dane_zlecenie(8)), "# ### ##0 zł")
             Catch ex As Exception
                 Form_PokazZlecen2Em1.Label_KRobocizny.Text = 0
                 Form_PokazZlecen2Em1.Label_Procent.Text = "Zysk firmy 0%:"
@@ -369,55 +366,55 @@ Partial Module Module1
                     Form_PokazZlecen2Em1.FlowLayoutPanel1.Controls(i).Dispose()
                 Next
                 Form_PokazZlecen2Em1.FlowLayoutPanel1.Controls.Clear()
-                Dim razem_kMaterialow As Double = 0 'Napiały o zaokragleniu => napiały_kMaterialow & napiały_bez_kMaterialow 
-                Dim razem_bezMateriał As Double = 0 'Suma kosztów z materiałami
-                Dim zaokraglone_calosc As Double = 0 'Suma kosztów zaokrąglonych
-                Dim wysokosci_controlow As Boolean = JK_Biblioteka_1.JK_Rejestry.Rejestr_Odczytaj("Czy łączyć karty dla zlecenia <tak/nie>").ToString.ToUpper = "TAK"
+                Dim Suma_Wynik As Double = 0
+                Dim Suma_Zadane As Double = 0
+                Dim Suma_Przepr As Double = 0
+                Dim Czy_Laczyc_karty As Boolean = JK_Biblioteka_1.JK_Rejestry.Rejestr_Odczytaj("Czy łączyć karty dla zlecenia <tak/nie>").ToString.ToUpper = "TAK"
                 'Tworzenie podsumowania wszytkich ludzi pracujących nad zleceniem
                 Dim ktoposumowaniePracownikow As New ArrayList
                 For Each dane_wydanie As Object() In _wydanie
-                    Dim user As New UserControl2
+                    Dim karta As New UserControl2
                     'Dla danego Zlecenia
                     If dane_wydanie(0) = jednoZLecenie Then
-                        'Dla danego nieobecnego.
-                        If Not wysokosci_controlow Then
-                            user.Label_Wykonawca.Text = dane_wydanie(3).Trim
-                            Dim bezbrygady_kto As String = "!!! Brak brygady !!!"
+                        'Karta dla każdego wiersza
+                        If Not Czy_Laczyc_karty Then
+                            karta.Label_Wykonawca.Text = dane_wydanie(3).Trim
+                            Dim brygada As String = "!!! Brak brygady !!!"
                             ' Same rules as the single-screen cards: figures appear only after a
                             ' brigade match, and only the first matching _rozlicz row counts.
-                            For Each kto_Brak As Object() In _brygady
-                                If kto_Brak(0) = dane_wydanie(3) Then
-                                    bezbrygady_kto = kto_Brak(1).Trim
+                            For Each dane_brygady As Object() In _brygady
+                                If dane_brygady(0) = dane_wydanie(3) Then
+                                    brygada = dane_brygady(1).Trim
                                     'Rozliczenie w rozbiciu Jak suma dla danego zlecenia/brygady/kto
                                     For Each dane_rozliczenie As Object() In _rozlicz
                                         If dane_rozliczenie(0) = jednoZLecenie And dane_rozliczenie(1) = dane_wydanie(1) And dane_rozliczenie(2) = dane_wydanie(2) Then
                                             If JK_Biblioteka_1.JK_Rejestry.Rejestr_Odczytaj("Czy zaokrąglać <tak/nie>").ToString.ToUpper.Trim = "TAK" Then
                                                 'Zaokrąglanie w każdym składniku ewidencji
-                                                user.Label_Zadane.Text = Format(Math.Round(CDbl(dane_rozliczenie(3)) * CDbl(dane_Now_stary(3)), 0), "######0")
-                                                user.Label_Przepr.Text = Format(Math.Round(CDbl(dane_rozliczenie(4)) * CDbl(dane_Now_stary(5)), 0), "######0")
-                                                user.Label_Wynik.Text = Format(Math.Round(CDbl(dane_rozliczenie(3)) * CDbl(dane_Now_stary(3)), 0) - Math.Round(CDbl(dane_rozliczenie(4)) * CDbl(dane_Now_stary(5)), 0), "######0")
-                                                razem_kMaterialow = razem_kMaterialow + (Math.Round(CDbl(dane_rozliczenie(3)) * CDbl(dane_Now_stary(3)), 0) - Math.Round(CDbl(dane_rozliczenie(4)) * CDbl(dane_Now_stary(5)), 0))
-                                                razem_bezMateriał = razem_bezMateriał + Math.Round(CDbl(dane_rozliczenie(3)) * CDbl(dane_Now_stary(3)), 0)
-                                                zaokraglone_calosc = zaokraglone_calosc + Math.Round(CDbl(dane_rozliczenie(4)) * CDbl(dane_Now_stary(5)), 0)
+                                                karta.Label_Zadane.Text = Format(Math.Round(CDbl(dane_rozliczenie(3)) * CDbl(dane_zlecenie(3)), 0), "######0")
+                                                karta.Label_Przepr.Text = Format(Math.Round(CDbl(dane_rozliczenie(4)) * CDbl(dane_zlecenie(5)), 0), "######0")
+                                                karta.Label_Wynik.Text = Format(Math.Round(CDbl(dane_rozliczenie(3)) * CDbl(dane_zlecenie(3)), 0) - Math.Round(CDbl(dane_rozliczenie(4)) * CDbl(dane_zlecenie(5)), 0), "######0")
+                                                Suma_Wynik = Suma_Wynik + (Math.Round(CDbl(dane_rozliczenie(3)) * CDbl(dane_zlecenie(3)), 0) - Math.Round(CDbl(dane_rozliczenie(4)) * CDbl(dane_zlecenie(5)), 0))
+                                                Suma_Zadane = Suma_Zadane + Math.Round(CDbl(dane_rozliczenie(3)) * CDbl(dane_zlecenie(3)), 0)
+                                                Suma_Przepr = Suma_Przepr + Math.Round(CDbl(dane_rozliczenie(4)) * CDbl(dane_zlecenie(5)), 0)
                                             Else
                                                 'Słynna poprawka
-                                                user.Label_Zadane.Text = Format(CDbl(dane_rozliczenie(3)) * CDbl(dane_Now_stary(3)), "####0.000")
-                                                user.Label_Przepr.Text = Format(CDbl(dane_rozliczenie(4)) * CDbl(dane_Now_stary(5)), "####0.000")
-                                                user.Label_Wynik.Text = Format(CDbl(dane_rozliczenie(3)) * CDbl(dane_Now_stary(3)) - CDbl(dane_rozliczenie(4)) * CDbl(dane_Now_stary(5)), "####0.000")
-                                                razem_kMaterialow = razem_kMaterialow + (CDbl(dane_rozliczenie(3)) * CDbl(dane_Now_stary(3)) - CDbl(dane_rozliczenie(4)) * CDbl(dane_Now_stary(5)))
-                                                razem_bezMateriał = razem_bezMateriał + CDbl(dane_rozliczenie(3)) * CDbl(dane_Now_stary(3))
-                                                zaokraglone_calosc = zaokraglone_calosc + CDbl(dane_rozliczenie(4)) * CDbl(dane_Now_stary(5))
+                                                karta.Label_Zadane.Text = Format(CDbl(dane_rozliczenie(3)) * CDbl(dane_zlecenie(3)), "####0.000")
+                                                karta.Label_Przepr.Text = Format(CDbl(dane_rozliczenie(4)) * CDbl(dane_zlecenie(5)), "####0.000")
+                                                karta.Label_Wynik.Text = Format(CDbl(dane_rozliczenie(3)) * CDbl(dane_zlecenie(3)) - CDbl(dane_rozliczenie(4)) * CDbl(dane_zlecenie(5)), "####0.000")
+                                                Suma_Wynik = Suma_Wynik + (CDbl(dane_rozliczenie(3)) * CDbl(dane_zlecenie(3)) - CDbl(dane_rozliczenie(4)) * CDbl(dane_zlecenie(5)))
+                                                Suma_Zadane = Suma_Zadane + CDbl(dane_rozliczenie(3)) * CDbl(dane_zlecenie(3))
+                                                Suma_Przepr = Suma_Przepr + CDbl(dane_rozliczenie(4)) * CDbl(dane_zlecenie(5))
                                             End If
-                                            If CDbl(dane_rozliczenie(3)) * CDbl(dane_Now_stary(3)) - CDbl(dane_rozliczenie(4)) * CDbl(dane_Now_stary(5)) < 0 Then
-                                                user.Label_Przepr.ForeColor = Color.Red
-                                                user.Label_Wykonawca.ForeColor = Color.Red
-                                                user.Label_Wynik.ForeColor = Color.Red
-                                                user.Label_Zadane.ForeColor = Color.Red
+                                            If CDbl(dane_rozliczenie(3)) * CDbl(dane_zlecenie(3)) - CDbl(dane_rozliczenie(4)) * CDbl(dane_zlecenie(5)) < 0 Then
+                                                karta.Label_Przepr.ForeColor = Color.Red
+                                                karta.Label_Wykonawca.ForeColor = Color.Red
+                                                karta.Label_Wynik.ForeColor = Color.Red
+                                                karta.Label_Zadane.ForeColor = Color.Red
                                                 ' Label_Strata marks a loss on the card and is set
                                                 ' explicitly either way.
-                                                user.Label_Strata.Visible = True
+                                                karta.Label_Strata.Visible = True
                                             Else
-                                                user.Label_Strata.Visible = False
+                                                karta.Label_Strata.Visible = False
                                             End If
                                             Exit For
                                         End If
@@ -425,14 +422,13 @@ Partial Module Module1
                                     Exit For
                                 End If
                             Next
-                            user.Label_Wykonawca.Text = user.Label_Wykonawca.Text & " " & bezbrygady_kto
+                            karta.Label_Wykonawca.Text = karta.Label_Wykonawca.Text & " " & brygada
                             ' Card width depends on the layout: 952 here, 609 on the single
                             ' screen.
-                            user.Width = 952
-                            Form_PokazZlecen2Em1.FlowLayoutPanel1.Controls.Add(user)
+                            karta.Width = 952
+                            Form_PokazZlecen2Em1.FlowLayoutPanel1.Controls.Add(karta)
                         Else
-                            'Dla wysokosci Controlow
-                            'nowa Dodaję wszystkie stałe lub sprawdzam wyskosc
+                            'Karty łączone dla pracownika
                             Dim nowa As Boolean = True
                             For Each kto In ktoposumowaniePracownikow
                                 If kto(0) = dane_wydanie(0) And kto(1) = dane_wydanie(3) Then
@@ -441,37 +437,37 @@ Partial Module Module1
                                 End If
                             Next
                             'Szukam brygady do pracownika
-                            Dim bezbrygady_kto As String = "!!! Brak Brygady !!!"
-                            For Each kto_Brak In _brygady
-                                If kto_Brak(0) = dane_wydanie(3) Then
-                                    bezbrygady_kto = kto_Brak(1)
+                            Dim brygada As String = "!!! Brak Brygady !!!"
+                            For Each dane_brygady In _brygady
+                                If dane_brygady(0) = dane_wydanie(3) Then
+                                    brygada = dane_brygady(1)
                                     Exit For
                                 End If
                             Next
 
-                            Dim zaokraglone_brak As Double = 0
-                            Dim zaokraglone_wykonane As Double = 0
+                            Dim Zadane_pracownika As Double = 0
+                            Dim Przepr_pracownika As Double = 0
                             For Each dane_rozliczenie As Object() In _rozlicz
                                 If dane_rozliczenie(0) = jednoZLecenie And dane_rozliczenie(1) = dane_wydanie(1) And dane_rozliczenie(2) = dane_wydanie(2) Then
                                     If JK_Biblioteka_1.JK_Rejestry.Rejestr_Odczytaj("Czy zaokrąglać <tak/nie>").ToString.ToUpper.Trim = "TAK" Then
-                                        zaokraglone_brak = zaokraglone_brak + Math.Round(CDbl(dane_rozliczenie(3)) * CDbl(dane_Now_stary(3)), 0)
-                                        zaokraglone_wykonane = zaokraglone_wykonane + Math.Round(CDbl(dane_rozliczenie(4)) * CDbl(dane_Now_stary(5)), 0)
+                                        Zadane_pracownika = Zadane_pracownika + Math.Round(CDbl(dane_rozliczenie(3)) * CDbl(dane_zlecenie(3)), 0)
+                                        Przepr_pracownika = Przepr_pracownika + Math.Round(CDbl(dane_rozliczenie(4)) * CDbl(dane_zlecenie(5)), 0)
                                     Else
-                                        zaokraglone_brak = zaokraglone_brak + CDbl(dane_rozliczenie(3)) * CDbl(dane_Now_stary(3))
-                                        zaokraglone_wykonane = zaokraglone_wykonane + CDbl(dane_rozliczenie(4)) * CDbl(dane_Now_stary(5))
+                                        Zadane_pracownika = Zadane_pracownika + CDbl(dane_rozliczenie(3)) * CDbl(dane_zlecenie(3))
+                                        Przepr_pracownika = Przepr_pracownika + CDbl(dane_rozliczenie(4)) * CDbl(dane_zlecenie(5))
                                     End If
                                 End If
                             Next
-                            razem_kMaterialow = razem_kMaterialow + ((zaokraglone_brak - zaokraglone_wykonane))
-                            razem_bezMateriał = razem_bezMateriał + (zaokraglone_brak)
-                            zaokraglone_calosc = zaokraglone_calosc + (zaokraglone_wykonane)
+                            Suma_Wynik = Suma_Wynik + ((Zadane_pracownika - Przepr_pracownika))
+                            Suma_Zadane = Suma_Zadane + (Zadane_pracownika)
+                            Suma_Przepr = Suma_Przepr + (Przepr_pracownika)
                             If nowa = True Then
-                                ktoposumowaniePracownikow.Add({dane_wydanie(0), dane_wydanie(3), bezbrygady_kto, zaokraglone_brak, zaokraglone_wykonane})
+                                ktoposumowaniePracownikow.Add({dane_wydanie(0), dane_wydanie(3), brygada, Zadane_pracownika, Przepr_pracownika})
                             Else
                                 For Each kto In ktoposumowaniePracownikow
                                     If kto(0) = dane_wydanie(0) And kto(1) = dane_wydanie(3) Then
-                                        kto(3) = kto(3) + zaokraglone_brak
-                                        kto(4) = kto(4) + zaokraglone_wykonane
+                                        kto(3) = kto(3) + Zadane_pracownika
+                                        kto(4) = kto(4) + Przepr_pracownika
                                         Exit For
                                     End If
                                 Next
@@ -479,40 +475,40 @@ Partial Module Module1
                         End If
                     End If
                     If JK_Biblioteka_1.JK_Rejestry.Rejestr_Odczytaj("Czy zaokrąglać <tak/nie>").ToString.ToUpper.Trim = "TAK" Then
-                        Form_PokazZlecen2Em1.Label_Razem1.Text = Format(razem_kMaterialow, "######0")
-                        Form_PokazZlecen2Em1.Label_Razem11.Text = Format(razem_bezMateriał, "######0")
-                        Form_PokazZlecen2Em1.Label_Razem111.Text = Format(zaokraglone_calosc, "######0")
+                        Form_PokazZlecen2Em1.Label_Razem1.Text = Format(Suma_Wynik, "######0")
+                        Form_PokazZlecen2Em1.Label_Razem11.Text = Format(Suma_Zadane, "######0")
+                        Form_PokazZlecen2Em1.Label_Razem111.Text = Format(Suma_Przepr, "######0")
                     Else
-                        Form_PokazZlecen2Em1.Label_Razem1.Text = Format(razem_kMaterialow, "####0.000")
-                        Form_PokazZlecen2Em1.Label_Razem11.Text = Format(razem_bezMateriał, "####0.000")
-                        Form_PokazZlecen2Em1.Label_Razem111.Text = Format(zaokraglone_calosc, "####0.000")
+                        Form_PokazZlecen2Em1.Label_Razem1.Text = Format(Suma_Wynik, "####0.000")
+                        Form_PokazZlecen2Em1.Label_Razem11.Text = Format(Suma_Zadane, "####0.000")
+                        Form_PokazZlecen2Em1.Label_Razem111.Text = Format(Suma_Przepr, "####0.000")
                     End If
                     ' This is re-evaluated after each row, so after the loop it reflects the
                     ' running sum of differences.
-                    Form_PokazZlecen2Em1.Label_Strata.Visible = razem_kMaterialow < 0
+                    Form_PokazZlecen2Em1.Label_Strata.Visible = Suma_Wynik < 0
                 Next
-                If wysokosci_controlow Then
-                    'dla Ilosci controlow
+                If Czy_Laczyc_karty Then
+                    'Karty łączone dla pracownika
                     For Each kto In ktoposumowaniePracownikow
-                        Dim user As New UserControl2
-                        user.Label_Wykonawca.Text = kto(1).Trim & " " & kto(2).Trim
-                        user.Label_Zadane.Text = kto(3)
-                        user.Label_Przepr.Text = kto(4)
-                        user.Label_Wynik.Text = kto(3) - kto(4)
-                        razem_kMaterialow = razem_kMaterialow + (kto(3) - kto(4))
-                        razem_bezMateriał = razem_bezMateriał + (kto(3))
-                        zaokraglone_calosc = zaokraglone_calosc + (kto(4))
+                        Dim karta As New UserControl2
+                        karta.Label_Wykonawca.Text = kto(1).Trim & " " & kto(2).Trim
+                        karta.Label_Zadane.Text = kto(3)
+                        karta.Label_Przepr.Text = kto(4)
+                        karta.Label_Wynik.Text = kto(3) - kto(4)
+                        Suma_Wynik = Suma_Wynik + (kto(3) - kto(4))
+                        Suma_Zadane = Suma_Zadane + (kto(3))
+                        Suma_Przepr = Suma_Przepr + (kto(4))
                         If (kto(3) - kto(4)) < 0 Then
-                            user.Label_Przepr.ForeColor = Color.Red
-                            user.Label_Wykonawca.ForeColor = Color.Red
-                            user.Label_Wynik.ForeColor = Color.Red
-                            user.Label_Zadane.ForeColor = Color.Red
-                            user.Label_Strata.Visible = True
+                            karta.Label_Przepr.ForeColor = Color.Red
+                            karta.Label_Wykonawca.ForeColor = Color.Red
+                            karta.Label_Wynik.ForeColor = Color.Red
+                            karta.Label_Zadane.ForeColor = Color.Red
+                            karta.Label_Strata.Visible = True
                         Else
-                            user.Label_Strata.Visible = False
+                            karta.Label_Strata.Visible = False
                         End If
-                        user.Width = 952
-                        Form_PokazZlecen2Em1.FlowLayoutPanel1.Controls.Add(user)
+                        karta.Width = 952
+                        Form_PokazZlecen2Em1.FlowLayoutPanel1.Controls.Add(karta)
                     Next
                 End If
             Catch ex As Exception
@@ -527,14 +523,13 @@ Partial Module Module1
                 Form_PokazZlecen2Em2.Label_OpisZlecenia.Text = ""
             End Try
             Try
-                opisZlecenia2 = "Kontrakt dla firmy " & dane_Now_stary(10) & ". Waga całkowita " & dane_Now_stary(11) & "kg. Technolog prowadzący: " & dane_Now_stary(12) & ", Mistrz prowadzący: " & dane_Now_stary(13) & vbCrLf & vbCrLf & opisZlecenia2
+                opisZlecenia2 = "Kontrakt dla firmy " & dane_zlecenie(10) & ". Waga całkowita " & dane_zlecenie(11) & "kg. Technolog prowadzący: " & dane_zlecenie(12) & ", Mistrz prowadzący: " & dane_zlecenie(13) & vbCrLf & vbCrLf & opisZlecenia2
             Catch ex As Exception
-                Dim procentDoNowego As Object = 0
             End Try
             Form_PokazZlecen.ProgressBar1.Value = 0
-            For Each dataa In _zaawans
-                If dataa(0) = jednoZLecenie Then
-                    Form_PokazZlecen.ProgressBar1.Value = dataa(1)
+            For Each dane_zaawans In _zaawans
+                If dane_zaawans(0) = jednoZLecenie Then
+                    Form_PokazZlecen.ProgressBar1.Value = dane_zaawans(1)
                     Exit For
                 End If
             Next
