@@ -1,50 +1,50 @@
 Module Module_XML
 
     ''' <summary>
-    ''' _pom2 is parallel to _pom: entry _i holds the jobs of order _i, so it needs at least
-    ''' _pom.Count entries.
+    ''' wykonania is parallel to zlecenia: entry i holds the jobs of order i, so it needs at least
+    ''' zlecenia.Count entries.
     ''' </summary>
-    Sub Generuj_XML(ByVal _pom As ArrayList, ByVal _pom2 As ArrayList)
-        Dim _str As String
-        _str = "<?xml version=" + Chr(34) + "1.0" + Chr(34) + " encoding=" + Chr(34) + "Windows-1250" + Chr(34) + "?>" + Chr(13) + Chr(10)
-        _str = _str & "<JK_Pokaz_Zlecen_www_garlato_pl>" & Chr(13) + Chr(10)
+    Sub Generuj_XML(ByVal zlecenia As ArrayList, ByVal wykonania As ArrayList)
+        Dim xml As String
+        xml = "<?xml version=""1.0"" encoding=""Windows-1250""?>" + vbCrLf
+        xml = xml & "<JK_Pokaz_Zlecen_www_garlato_pl>" & vbCrLf
 
-        For _i As Integer = 0 To _pom.Count - 1
-            _str = _str & "<PozZlecenie>" & Chr(13) + Chr(10)
+        For i As Integer = 0 To zlecenia.Count - 1
+            xml = xml & "<PozZlecenie>" & vbCrLf
 
-            Dim _pom_s As ArrayList = CType(_pom(_i), ArrayList)
-            For _ii As Integer = 0 To _pom_s.Count - 1
+            Dim pola As ArrayList = CType(zlecenia(i), ArrayList)
+            For j As Integer = 0 To pola.Count - 1
                 ' Each field is a pair: item 0 becomes the tag name and item 1 its text.
-                _str = _str & "<" & (_pom(_i)(_ii))(0) & ">" & _
-                                  System.Security.SecurityElement.Escape(CStr((_pom(_i)(_ii))(1))) & _
-                               "</" & (_pom(_i)(_ii))(0) & ">" & Chr(13) + Chr(10)
+                xml = xml & "<" & pola(j)(0) & ">" & _
+                                  System.Security.SecurityElement.Escape(CStr(pola(j)(1))) & _
+                               "</" & pola(j)(0) & ">" & vbCrLf
             Next
 
-            Dim _pom_s2 As ArrayList = CType(_pom2(_i), ArrayList)
-            For _ii As Integer = 0 To _pom_s2.Count - 1
-                _str = _str & "<PozWykonanie>" & Chr(13) + Chr(10)
-                Dim _pom_s3() As Object = _pom_s2(_ii)
+            Dim wiersze As ArrayList = CType(wykonania(i), ArrayList)
+            For j As Integer = 0 To wiersze.Count - 1
+                xml = xml & "<PozWykonanie>" & vbCrLf
+                Dim wiersz() As Object = wiersze(j)
                 'poz 1-3 >> te dane nie są teraz w tabeli WYKONANE
-                For _iii As Integer = 1 To _pom_s3.Count - 1
+                For k As Integer = 1 To wiersz.Count - 1
                     ' Tags are named p1, p2 and so on by position, so item 0 is never written.
-                    _str = _str & "<" & "p" & CStr(_iii) & ">" & _
-                                    System.Security.SecurityElement.Escape(CStr(_pom_s3(_iii))) & _
-                                  "</" & "p" & _iii & ">" & Chr(13) + Chr(10)
+                    xml = xml & "<p" & k & ">" & _
+                                    System.Security.SecurityElement.Escape(CStr(wiersz(k))) & _
+                                  "</p" & k & ">" & vbCrLf
                 Next
-                _str = _str & "</PozWykonanie>" & Chr(13) + Chr(10)
+                xml = xml & "</PozWykonanie>" & vbCrLf
             Next
 
-            _str = _str & "</PozZlecenie>" & Chr(13) + Chr(10)
+            xml = xml & "</PozZlecenie>" & vbCrLf
         Next
-        _str = _str & "</JK_Pokaz_Zlecen_www_garlato_pl>" & Chr(13) + Chr(10)
+        xml = xml & "</JK_Pokaz_Zlecen_www_garlato_pl>" & vbCrLf
 
         Try
             ' False overwrites the file on each call, and the system code page must be 1250 to
             ' match the header.
-            Dim _w As New System.IO.StreamWriter("c:\JK_Pokaz_Zlecen\wydruk.xml", False, System.Text.Encoding.Default)
-            _w.Write(_str)
+            Dim plik As New System.IO.StreamWriter("c:\JK_Pokaz_Zlecen\wydruk.xml", False, System.Text.Encoding.Default)
+            plik.Write(xml)
 
-            _w.Close()
+            plik.Close()
         Catch ex As Exception
             Komunikat("Czerwone", "ICO_Uwaga", "Uwaga", ex.Message, , "ICO_OK")
         End Try
