@@ -226,22 +226,21 @@ Public Class Form_PokazZlecen
             ' empty columns and zero sums.
             For Each ob In FlowLayoutPanel111.Controls
                 If Not TypeOf (ob) Is ScrollBar Then
-                    Dim x As New UserControl1
-                    x = DirectCast(ob, UserControl1)
-                    wykonawca = wykonawca & x.Label_Wykonawca.Text & vbNewLine
-                    zadane = zadane & x.Label_Zadane.Text & vbNewLine
-                    godz = godz & x.Label_Godziny.Text & vbNewLine
+                    Dim karta As UserControl1 = DirectCast(ob, UserControl1)
+                    wykonawca = wykonawca & karta.Label_Wykonawca.Text & vbNewLine
+                    zadane = zadane & karta.Label_Zadane.Text & vbNewLine
+                    godz = godz & karta.Label_Godziny.Text & vbNewLine
                     ' The " - " and " = " prefixes and one vbNewLine per row keep the printed
                     ' columns aligned row by row with the worker names.
-                    przepr = przepr & " - " & x.Label_Przepr.Text & vbNewLine
-                    wynik = wynik & " = " & x.Label_Wynik.Text & vbNewLine
+                    przepr = przepr & " - " & karta.Label_Przepr.Text & vbNewLine
+                    wynik = wynik & " = " & karta.Label_Wynik.Text & vbNewLine
 
                     ' CDbl parses the label text with the current culture and throws on text that
                     ' is not a number.
-                    planow_suma = planow_suma + CDbl(x.Label_Godziny.Text)
-                    zadane_suma = zadane_suma + CDbl(x.Label_Zadane.Text)
-                    przepr_suma = przepr_suma + CDbl(x.Label_Przepr.Text)
-                    wynik_suma = wynik_suma + CDbl(x.Label_Wynik.Text)
+                    planow_suma = planow_suma + CDbl(karta.Label_Godziny.Text)
+                    zadane_suma = zadane_suma + CDbl(karta.Label_Zadane.Text)
+                    przepr_suma = przepr_suma + CDbl(karta.Label_Przepr.Text)
+                    wynik_suma = wynik_suma + CDbl(karta.Label_Wynik.Text)
                 End If
             Next
 

@@ -16,10 +16,10 @@ Public Class Form_PokazZlecen2Em1
     ''' Only the screen switch pauses here; the list keeps scrolling.
     ''' </summary>
     Private Sub TSB_Autor_Click(sender As Object, e As EventArgs) Handles TSB_Autor.Click
-        Dim Ta As New Form_Autor
+        Dim formularz As New Form_Autor
         Timer3.Enabled = False
-        Ta.ShowDialog(Me)
-        Ta.Dispose()
+        formularz.ShowDialog(Me)
+        formularz.Dispose()
         Timer3.Enabled = True
     End Sub
 
@@ -92,11 +92,11 @@ Public Class Form_PokazZlecen2Em1
     End Sub
 
     Private Sub TSB_Konfiguracja_Click(sender As System.Object, e As System.EventArgs) Handles TSB_Konfiguracja.Click
-        Dim OF00 As New Form_Log_Serwer
+        Dim formularz As New Form_Log_Serwer
         Timer1.Enabled = False
         Timer3.Enabled = False
-        OF00.ShowDialog(Me)
-        OF00.Dispose()
+        formularz.ShowDialog(Me)
+        formularz.Dispose()
         Komunikat("Czerwone", "ICO_Uwaga", "Uwaga", "Aby zmiany zostały wprowadzone uruchom ponownie aplikację!", "", "ICO_OK", "", "")
         Timer1.Enabled = True
         Timer3.Enabled = True
@@ -115,36 +115,35 @@ Public Class Form_PokazZlecen2Em1
         Dim Element As Object
 
         Dim Wykonawcy As String, Zadane As String, Przepracowane As String, Wynik As String
-        Dim MES As New ArrayList
-        MES.Add(New String() {"zlecenie", Label_Zlecenie.Text})
-        MES.Add(New String() {"termin", Label_Termin.Text})
-        MES.Add(New String() {"do_konca", Label_DoKonca.Text})
-        MES.Add(New String() {"koszt_1_rgb", Label_Godzina.Text})
-        MES.Add(New String() {"koszt_mat", Label_KMaterialow.Text})
-        MES.Add(New String() {"koszt_usl_obcych", Label_KObcych.Text})
-        MES.Add(New String() {"zysk_firmy", Label_Zysk.Text})
-        MES.Add(New String() {"koszt_rob", Label_KRobocizny.Text})
-        MES.Add(New String() {"razem", Label_Razem.Text})
-        MES.Add(New String() {"informacje_do_zlecenia", "informacje_do_zleceniainformacje_do_zleceniainformacje_do_zleceniainformacje_do_zleceniainformacje_do_zleceniainformacje_do_zlecenia"})
+        Dim Lista_Naglowek As New ArrayList
+        Lista_Naglowek.Add(New String() {"zlecenie", Label_Zlecenie.Text})
+        Lista_Naglowek.Add(New String() {"termin", Label_Termin.Text})
+        Lista_Naglowek.Add(New String() {"do_konca", Label_DoKonca.Text})
+        Lista_Naglowek.Add(New String() {"koszt_1_rgb", Label_Godzina.Text})
+        Lista_Naglowek.Add(New String() {"koszt_mat", Label_KMaterialow.Text})
+        Lista_Naglowek.Add(New String() {"koszt_usl_obcych", Label_KObcych.Text})
+        Lista_Naglowek.Add(New String() {"zysk_firmy", Label_Zysk.Text})
+        Lista_Naglowek.Add(New String() {"koszt_rob", Label_KRobocizny.Text})
+        Lista_Naglowek.Add(New String() {"razem", Label_Razem.Text})
+        Lista_Naglowek.Add(New String() {"informacje_do_zlecenia", "informacje_do_zleceniainformacje_do_zleceniainformacje_do_zleceniainformacje_do_zleceniainformacje_do_zleceniainformacje_do_zlecenia"})
 
         Wykonawcy = "" : Zadane = "" : Przepracowane = "" : Wynik = ""
         ' Every child except a scroll bar is read as a UserControl2 row. Each column gets one line
         ' per row, so the columns line up by index.
         For Each Element In FlowLayoutPanel1.Controls
             If Not TypeOf (Element) Is ScrollBar Then
-                Dim UC As New UserControl2
-                UC = Element
-                Wykonawcy += UC.Label_Wykonawca.Text & vbCrLf
-                Zadane += UC.Label_Zadane.Text & vbCrLf
-                Przepracowane += UC.Label_Przepr.Text & vbCrLf
-                Wynik += UC.Label_Wynik.Text & vbCrLf
+                Dim karta As UserControl2 = Element
+                Wykonawcy += karta.Label_Wykonawca.Text & vbCrLf
+                Zadane += karta.Label_Zadane.Text & vbCrLf
+                Przepracowane += karta.Label_Przepr.Text & vbCrLf
+                Wynik += karta.Label_Wynik.Text & vbCrLf
             End If
         Next
-        MES.Add(New String() {"wykonawca", Wykonawcy})
-        MES.Add(New String() {"zadane", Zadane})
-        MES.Add(New String() {"przepracowane", Przepracowane})
-        MES.Add(New String() {"wynik", Wynik})
+        Lista_Naglowek.Add(New String() {"wykonawca", Wykonawcy})
+        Lista_Naglowek.Add(New String() {"zadane", Zadane})
+        Lista_Naglowek.Add(New String() {"przepracowane", Przepracowane})
+        Lista_Naglowek.Add(New String() {"wynik", Wynik})
 
-        Drukuj_Raport("jk_pokaz_zlecen.rpt", "", MES, True)
+        Drukuj_Raport("jk_pokaz_zlecen.rpt", "", Lista_Naglowek, True)
     End Sub
 End Class
