@@ -3,7 +3,7 @@ Imports JK_Biblioteka_1.Module_JK_Funkcje
 
 Public Class Form_zdjecia1
     Dim numer_zdjecia As Integer = 0
-    Dim pom_imi As Boolean = False
+    Dim imi_pokazane As Boolean = False
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         If _zdjecia1.Count > 0 And numer_zdjecia < _zdjecia1.Count Then
@@ -21,7 +21,7 @@ Public Class Form_zdjecia1
             End Try
         Else
             _zdjecia1_cykl = 0
-            If Not pom_imi Then
+            If Not imi_pokazane Then
                 Try
                     ' The file name carries day then month, e.g. 5 March gives imi_0503.jpg.
                     PictureBox1.Load(JK_Biblioteka_1.Module_JK_Funkcje.JK_Path_Separator(JK_Rejestry.Rejestr_Odczytaj("Ścieżka do plików TXT"), "\") + "imi_" + Format(Now, "ddMM") + ".jpg")
@@ -29,11 +29,9 @@ Public Class Form_zdjecia1
                     PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
                     PictureBox1.Refresh()
                 Catch ex As Exception
-                    Dim zawartosc As Object
-                    zawartosc = ""
                 End Try
                 ' Set even when loading failed, so the next tick closes the form.
-                pom_imi = True
+                imi_pokazane = True
             Else
                 Timer1.Enabled = False
                 Me.Hide()
@@ -44,7 +42,7 @@ Public Class Form_zdjecia1
 
 
     Private Sub Form_zdjecia1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        pom_imi = False
+        imi_pokazane = False
         numer_zdjecia = 0
         Timer1.Enabled = False
         wczytaj_zdjecia1()

@@ -23,7 +23,7 @@ Partial Public Module Module1
     Public _material As New ArrayList
     Public _materialNR As Integer = 0
     Public _usluga As New ArrayList
-    Public _uslugalNR As Integer = 0
+    Public _uslugaNR As Integer = 0
     Public _zlecenie As New ArrayList
     Public _zlecenieNR As Integer = 0
     Public _wydanie As New ArrayList
@@ -201,7 +201,7 @@ Partial Public Module Module1
     End Sub
 
     Public Sub wczytaj_usluga()
-        _uslugalNR = 0
+        _uslugaNR = 0
         _usluga.Clear()
         Dim objReader As StreamReader
         Try
