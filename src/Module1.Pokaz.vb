@@ -215,11 +215,11 @@ Partial Module Module1
                                     If JK_Biblioteka_1.JK_Rejestry.Rejestr_Odczytaj("Czy zaokrąglać <tak/nie>").ToString.ToUpper.Trim = "TAK" Then
                                         Zadane_pracownika = Zadane_pracownika + Math.Round(CDbl(dane_rozliczenie(3)) * CDbl(dane_zlecenie(3)), 0)
                                         Przepr_pracownika = Przepr_pracownika + Math.Round(CDbl(dane_rozliczenie(4)) * CDbl(dane_zlecenie(5)), 0)
-                                        Godziny_pracownika = Godziny_pracownika + Math.Round(CDbl(Zadane_pracownika / Form_PokazZlecen.Label_Godzina.Text), 0)
+                                        Godziny_pracownika = Godziny_pracownika + Math.Round(Zadane_pracownika / Form_PokazZlecen.Label_Godzina.Text, 0)
                                     Else
                                         Zadane_pracownika = Zadane_pracownika + CDbl(dane_rozliczenie(3)) * CDbl(dane_zlecenie(3))
                                         Przepr_pracownika = Przepr_pracownika + CDbl(dane_rozliczenie(4)) * CDbl(dane_zlecenie(5))
-                                        Godziny_pracownika = Godziny_pracownika + CDbl(Zadane_pracownika / Form_PokazZlecen.Label_Godzina.Text)
+                                        Godziny_pracownika = Godziny_pracownika + Zadane_pracownika / Form_PokazZlecen.Label_Godzina.Text
                                     End If
                                 End If
                             Next
